@@ -1,0 +1,4 @@
+Public Enum SourceLanguage
+    VB_NET
+    CSHARP
+End Enum
