@@ -1,18 +1,18 @@
 Partial Public NotInheritable Class SourceCompiler
     Public Shared Function CompileFromSource(ByVal code As String, ByVal reference As String, ByVal type As SourceLanguage) As CodeDom.Compiler.CompilerResults
-        Dim tmp As CodeDom.Compiler.CodeDomProvider = Nothing
+        Dim provider As CodeDom.Compiler.CodeDomProvider = Nothing
         Select Case type
             Case SourceLanguage.VB_NET
-                tmp = New Microsoft.VisualBasic.VBCodeProvider
+                provider = New Microsoft.VisualBasic.VBCodeProvider
             Case SourceLanguage.CSHARP
-                tmp = New Microsoft.CSharp.CSharpCodeProvider
+                provider = New Microsoft.CSharp.CSharpCodeProvider
         End Select
-        ' A language value outside both cases leaves tmp as Nothing, so CreateCompiler fails with
+        ' A language value outside both cases leaves provider as Nothing, so CreateCompiler fails with
         ' a NullReferenceException.
-        Return CompileFromProvider(code, reference, tmp)
+        Return CompileFromProvider(code, reference, provider)
     End Function
     Public Shared Function CompileFromProvider(ByVal code As String, ByVal reference As String, ByVal compiler As CodeDom.Compiler.CodeDomProvider) As CodeDom.Compiler.CompilerResults
-        Dim id As CodeDom.Compiler.ICodeCompiler = compiler.CreateCompiler()
+        Dim codeCompiler As CodeDom.Compiler.ICodeCompiler = compiler.CreateCompiler()
         Dim cp As New CodeDom.Compiler.CompilerParameters
         With cp
             .GenerateExecutable = False
@@ -28,8 +28,7 @@ Partial Public NotInheritable Class SourceCompiler
             ' be named that way.
             .ReferencedAssemblies.Add(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & ".dll")
         End With
-        Dim returnedObj As CodeDom.Compiler.CompilerResults = id.CompileAssemblyFromSource(cp, code)
-        Return returnedObj
+        Return codeCompiler.CompileAssemblyFromSource(cp, code)
     End Function
     Public Shared Function CreateImplementation(ByVal referencedAssembly As System.Reflection.Assembly, ByVal [interface] As String) As Object
         Dim tp As Type
